@@ -1,0 +1,109 @@
+Public Class Talrovik_Codes
+
+    Private Sub Talrovik_Codes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Load_File_Desc()
+    End Sub
+
+    Private Sub Load_File_Desc()
+        Dim codide As String = ""
+        list_codes.Items.Clear()
+        Try
+
+            Dim x As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Codes.ini")
+            Do While x.Peek >= 0
+                codide = x.ReadLine()
+                Dim pos As Integer = InStr(codide, "|")
+                Dim w As String = codide.Remove(pos - 1, codide.Length - pos + 1)
+                codide = codide.Remove(0, pos)
+                Dim li As System.Windows.Forms.ListViewItem = list_codes.Items.Add(w.ToUpper)
+                li.SubItems.Add(codide)
+            Loop
+            x.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub file_save()
+        Try
+            Using objWriter As New System.IO.StreamWriter(Application.StartupPath & "\data\Talrovik_Codes.ini")
+                For conta = 0 To list_codes.Items.Count - 1
+                    Dim s As String = list_codes.Items(conta).SubItems(0).Text & "|"
+                    s = s & list_codes.Items(conta).SubItems(1).Text
+                    objWriter.WriteLine(s)
+                Next
+                objWriter.Close()
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
+        End Try
+    End Sub
+
+    Private Sub b_add_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_add.Click
+        If nf1.Text = "" Then
+            MsgBox("Insert code", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+        If nf2.Text = "" Then
+            MsgBox("Insert Description", MsgBoxStyle.Critical)
+            Exit Sub
+        End If
+
+        Dim s As String = nf2.Text
+        s = s.Replace(vbCrLf, "<br>")
+        nf1.Text = nf1.Text.ToUpper
+
+        Dim f As Boolean = False
+        For conta = 0 To list_codes.Items.Count - 1
+            If nf1.Text.ToUpper = list_codes.Items(conta).SubItems(0).Text.ToUpper Then
+                list_codes.Items(conta).SubItems(1).Text = s
+                f = True
+                Exit For
+            End If
+        Next
+        If f = False Then
+            Dim myitem As New ListViewItem()
+            myitem = list_codes.Items.Add(nf1.Text)
+            myitem.SubItems.Add(s)
+        End If
+
+        file_save()
+        Load_File_Desc()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If list_codes.SelectedItems.Count <> 0 Then
+            Dim s1 As String = ""
+            For cont = 0 To list_codes.SelectedItems.Count - 1
+                s1 = s1 & "(" & list_codes.SelectedItems(cont).Text & ")  "
+            Next
+
+            If MessageBox.Show("Do you want to delete :" & s1, "Attention!!!", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                For conta = list_codes.SelectedItems.Count - 1 To 0 Step -1
+                    list_codes.Items(list_codes.SelectedItems(conta).Index).Remove()
+                Next
+                file_save()
+                Load_File_Desc()
+            End If
+        End If
+
+    End Sub
+
+    Private Sub nf1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nf1.TextChanged
+        If nf1.Text <> "" Then
+            Dim s As String = nf1.Text
+            s = s.Replace("<", "")
+            s = s.Replace(">", "")
+            nf1.Text = s
+        End If
+    End Sub
+
+    Private Sub list_codes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles list_codes.SelectedIndexChanged
+        If list_codes.SelectedItems.Count Then
+            nf1.Text = list_codes.SelectedItems(0).SubItems(0).Text
+            Dim s As String = list_codes.SelectedItems(0).SubItems(1).Text
+
+            nf2.Text = s
+
+        End If
+    End Sub
+End Class
