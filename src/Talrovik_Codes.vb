@@ -5,6 +5,14 @@ Public Class Talrovik_Codes
     End Sub
 
     Private Sub Load_File_Desc()
+        Load_File_Desc(list_codes)
+    End Sub
+
+    ''' <summary>
+    ''' Fills a code list from Talrovik_Codes.ini; the main form keeps its own copy for the Insert
+    ''' Code menus and the expansion.
+    ''' </summary>
+    Friend Shared Sub Load_File_Desc(ByVal list_codes As ListView)
         Dim codide As String = ""
         list_codes.Items.Clear()
         Try

@@ -9,7 +9,7 @@ Module Talrovik_general
         Dim key As String
         Dim valore As String = ""
         Try
-            Dim x As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\Data\Talrovik_Settings.ini")
+            Dim x As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Settings.ini")
             Do While x.Peek >= 0
                 codide = x.ReadLine()
                 Dim pos As Integer = InStr(codide, "|")
@@ -145,7 +145,7 @@ Module Talrovik_general
         Dim ultimoGG As Long
         Dim primoGG As Long
 
-        If seconda_reggiData.GetValue("Dx1") Is Nothing Then
+        If seconda_reggiData.GetValue("DX1") Is Nothing Then
             diff = DateDiff(DateInterval.Day, CDate("01/01/2000"), Today())
             seconda_reggiData.SetValue("DX1", diff)
             seconda_reggiData.SetValue("DX2", diff)
@@ -197,7 +197,7 @@ Module Talrovik_general
         Dim regkey As Microsoft.Win32.RegistryKey
 
         regkey = Registry.LocalMachine.CreateSubKey("Software\\Microsoft\\Wabbe")
-        If regkey.GetValue("Dx1") Is Nothing = False Then
+        If regkey.GetValue("DX1") Is Nothing = False Then
             first_Day = CLng(regkey.GetValue("DX1"))
             dtDay = DateDiff(DateInterval.Day, CDate("01/01/2000"), Today())
             diff = dtDay - first_Day

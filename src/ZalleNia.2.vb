@@ -172,7 +172,7 @@ Partial Public Class ZalleNia
 
     '*****************************************
     '**********   SYSTRAY MENUS'''''''''''''''
-    Private Sub CK_key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CK_key.Click
+    Private Sub CK_key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CK_key.Click, en_KR.Click
         state_icon()
     End Sub
     Private Sub NIC1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Icon_down.MouseDoubleClick
@@ -185,7 +185,21 @@ Partial Public Class ZalleNia
             Me.Select()
         End If
     End Sub
-    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        VISUAL_FORM = False
+        NIC1_MouseDoubleClick(sender, Nothing)
+    End Sub
+    Private Sub state_icon()
+        CK_key.Checked = Not CK_key.Checked
+    End Sub
+    Private Sub CK_key_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CK_key.CheckedChanged
+        ' The tray shows the state: Icon_down while keyboard reading is on, Icon_Disabled while off.
+        en_KR.Checked = CK_key.Checked
+        Icon_down.Visible = CK_key.Checked
+        Icon_Disabled.Visible = Not CK_key.Checked
+        text_digit.Text = ""
+    End Sub
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click, EsciToolStripMenuItem.Click
         ' The tray icon is hidden before End so it does not linger in the notification area. End
         ' stops the process without raising FormClosing.
         Icon_down.Visible = False
@@ -259,6 +273,7 @@ Partial Public Class ZalleNia
             Com_Code.Enabled = False
             Type_file.Enabled = False
             Save_IN.Enabled = False
+            BR_SAVE.BackColor = Color.Transparent
             Loadfiles()
         Catch ex As Exception
             MsgBox("Error Saving: " & ex.Message, 16, "Error!!!")
@@ -347,7 +362,8 @@ Partial Public Class ZalleNia
     Sub Set_Font_in_Box()
         Dim num As Integer
         If font_size.SelectedItem Is Nothing Then
-            num = 0
+            ' With no size chosen the box's own size is kept; a size of 0 makes no font.
+            num = Box_Data.Font.Size
         Else
             num = font_size.SelectedItem
         End If
@@ -582,7 +598,7 @@ Partial Public Class ZalleNia
         t_Search.Select()
         update_filter()
     End Sub
-    Private Sub RapidCodesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RapidCodesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RapidCodesToolStripMenuItem.Click
         Dim t As New Talrovik_Codes
         t.ShowDialog(Me)
         Load_Codes()
@@ -594,6 +610,115 @@ Partial Public Class ZalleNia
         If talrovik_path2 = "" And Save_IN.Text = "User" Then Save_IN.Text = "Local"
         If talrovik_path3 = "" And Save_IN.Text = "Group" Then Save_IN.Text = "Local"
     End Sub
+
+    Private Sub ZalleNia_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        check_license()
+        VISUAL_FORM = True
+        reset_path()
+        Load_Codes()
+        Add_Menu()
+        For Each ff As FontFamily In FontFamily.Families
+            font_Type.Items.Add(ff.Name)
+        Next
+        Timerx.Enabled = True
+    End Sub
+
+    '*****************************************
+    '**********   KEYBOARD READING'''''''''''''
+    Private Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Short
+
+    Private Sub Timerx_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timerx.Tick
+        ' Hide and minimize set VISUAL_FORM to False; the window then waits in the tray.
+        If Not VISUAL_FORM And Me.Visible Then Me.Visible = False
+        If CK_key.Checked Then Read_Keys()
+    End Sub
+
+    ''' <summary>
+    ''' Adds the letters and digits pressed since the last tick to text_digit; any other key ends
+    ''' the word. When text_digit ends with a snippet's code, the snippet replaces it.
+    ''' </summary>
+    Private Sub Read_Keys()
+        Dim enders() As Integer = {8, 9, 13, 27, 32, 37, 38, 39, 40, 186, 187, 188, 189, 190, 191, 192, 219, 220, 221, 222}
+        For Each k As Integer In enders
+            If GetAsyncKeyState(k) And 1 Then text_digit.Text = ""
+        Next
+        For k As Integer = 48 To 105
+            ' Bit 0 of the answer: pressed since the last call. 48-57 digits, 65-90 letters,
+            ' 96-105 the numeric keypad's digits.
+            If (k <= 57 Or (k >= 65 And k <= 90) Or k >= 96) AndAlso (GetAsyncKeyState(k) And 1) Then
+                text_digit.Text &= If(k >= 96, Chr(k - 48), Chr(k))
+            End If
+        Next
+        For Each itm As ListViewItem In list_all.Items
+            If itm.Text <> "" And text_digit.Text.ToUpper.EndsWith(itm.Text.ToUpper) Then
+                Write_Snippet(itm)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Erases the typed code and puts the snippet in its place: a .txt as text, a .rtf through the
+    ''' clipboard, a .mac as keys. Each <<CODE>> becomes that code's description, and in RTF each
+    ''' [NAME] becomes the RTF snippet NAME.
+    ''' </summary>
+    Private Sub Write_Snippet(ByVal itm As ListViewItem)
+        Dim full_path As String = itm.SubItems(1).Text
+        Dim ext As String = full_path.Remove(0, full_path.Length - 4).ToUpper
+        Try
+            SendKeys.SendWait("{BACKSPACE " & itm.Text.Length & "}")
+            If ext = ".RTF" Then
+                rtf_temp.LoadFile(full_path, RichTextBoxStreamType.RichText)
+                For Each li As ListViewItem In list_all.Items
+                    If li.SubItems(1).Text.ToUpper.EndsWith(".RTF") Then Replace_In_Rtf("[" & li.Text.ToUpper & "]", IO.File.ReadAllText(li.SubItems(1).Text), True)
+                Next
+                For Each li As ListViewItem In list_codes.Items
+                    Replace_In_Rtf("<<" & li.Text.ToUpper & ">>", li.SubItems(1).Text.Replace("<br>", vbCrLf), False)
+                Next
+                Dim dobj As New DataObject
+                dobj.SetData(DataFormats.Rtf, rtf_temp.Rtf)
+                dobj.SetData(DataFormats.Text, rtf_temp.Text)
+                Clipboard.SetDataObject(dobj)
+                SendKeys.SendWait("^v")
+            Else
+                Dim s1 As String = IO.File.ReadAllText(full_path)
+                If ext = ".TXT" Then s1 = Keys_Text(s1)
+                For Each li As ListViewItem In list_codes.Items
+                    s1 = s1.Replace("<<" & li.Text.ToUpper & ">>", Keys_Text(li.SubItems(1).Text.Replace("<br>", vbCrLf)))
+                Next
+                SendKeys.SendWait(s1)
+            End If
+            If CK_balloon.Checked Then Icon_down.ShowBalloonTip(1000, "ZalleNia", itm.Text, ToolTipIcon.Info)
+        Catch ex As Exception
+            MsgBox("Error writing " & itm.Text & ": " & ex.Message, MsgBoxStyle.Critical, "ZalleNia")
+        End Try
+        text_digit.Text = ""
+    End Sub
+
+    Private Sub Replace_In_Rtf(ByVal key As String, ByVal value As String, ByVal is_rtf As Boolean)
+        Dim pos As Integer = rtf_temp.Find(key, 0, RichTextBoxFinds.None)
+        Do While pos >= 0
+            If is_rtf Then rtf_temp.SelectedRtf = value Else rtf_temp.SelectedText = value
+            pos = rtf_temp.Find(key, rtf_temp.SelectionStart + rtf_temp.SelectionLength, RichTextBoxFinds.None)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Plain text as SendKeys keys: its key signs in braces and each line break as {ENTER}.
+    ''' </summary>
+    Private Function Keys_Text(ByVal s1 As String) As String
+        Dim s2 As String = ""
+        For Each lt As Char In s1.Replace(vbCrLf, vbLf)
+            If "+^%~(){}[]".Contains(lt) Then
+                s2 &= "{" & lt & "}"
+            ElseIf lt = vbLf Then
+                s2 &= "{ENTER}"
+            Else
+                s2 &= lt
+            End If
+        Next
+        Return s2
+    End Function
 
     Private Sub ck1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         update_filter()

@@ -386,7 +386,7 @@ Partial Public Class ZalleNia
         End If
     End Sub
 
-    Private Sub ZalleNia_Resize(sender As Object, e As EventArgs)
+    Private Sub ZalleNia_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Minimized Then VISUAL_FORM = False
     End Sub
 
@@ -399,6 +399,13 @@ Partial Public Class ZalleNia
 
         Dim Talrovik_License As New Talrovik_License
         Talrovik_License.ShowDialog(Me)
+        check_license()
+
+    End Sub
+
+    Private Sub check_license()
+
+        Dim Talrovik_License As Talrovik_License
         ' 0 means registered: the version shows in the title and the licence menu is hidden. 1
         ' keeps the features enabled but shows the licence menu. Above 1, the features are
         ' disabled and the licence dialog opens again.
@@ -417,6 +424,7 @@ Partial Public Class ZalleNia
                     End
                 End If
             Else
+                Me.Text = "ZalleNia ( trial: " & Talrovik_general.License_GimmeDays() & " days left )"
                 en_KR.Enabled = True
                 CK_key.Checked = True
             End If
@@ -429,23 +437,78 @@ Partial Public Class ZalleNia
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the folders and the balloon setting, then reloads the lists. The Local folder is the
+    ''' data folder beside the program unless Path_std_enabled is "False".
+    ''' </summary>
+    Private Sub reset_path()
+        talrovik_path1 = ""
+        If Load_Settings_Ini("Path_std_enabled") <> "False" Then talrovik_path1 = Application.StartupPath & "\data"
+        talrovik_path2 = Load_Settings_Ini("Path_user")
+        talrovik_path3 = Load_Settings_Ini("Path_group")
+        CK_balloon.Checked = (Load_Settings_Ini("balloon") = "True")
+        Loadfiles()
+    End Sub
+
+    Private Sub Loadfiles()
+        list_all.Items.Clear()
+        Load_FILES(talrovik_path1)
+        Load_FILES(talrovik_path2)
+        Load_FILES(talrovik_path3)
+        Load_File_Group()
+        update_filter()
+        Add_List()
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the tree: a node tagged "GR" for each group, and under it a node for each of its
+    ''' files whose code contains the Search text. A file node's Tag is its full path and its image
+    ''' is that of its list_all row, which tells type and place.
+    ''' </summary>
+    Private Sub update_filter()
+        List_Filter.Nodes.Clear()
+        For i = 0 To List_Group.Items.Count - 1
+            Dim full_path As String = List_Group.Items(i).SubItems(0).Text
+            Dim group_name As String = List_Group.Items(i).SubItems(1).Text
+            For Each itm As ListViewItem In list_all.Items
+                If itm.SubItems(1).Text = full_path And itm.Text.ToUpper.Contains(t_Search.Text.ToUpper) Then
+                    If Not List_Filter.Nodes.ContainsKey(group_name) Then List_Filter.Nodes.Add(group_name, group_name, 9, 10).Tag = "GR"
+                    List_Filter.Nodes(group_name).Nodes.Add(full_path, itm.Text, itm.ImageIndex, itm.ImageIndex).Tag = full_path
+                End If
+            Next
+        Next
+        List_Filter.ExpandAll()
+    End Sub
+
+    Private Sub Load_Codes()
+        Talrovik_Codes.Load_File_Desc(list_codes)
+        Add_Codes(CodeList)
+        Add_Codes(Code_list_Text)
+        Add_Codes(Code_list_macro)
+    End Sub
+
+    Private Sub rename_code()
+        ' A group node has no file; the tree menu offers Rename File only on file nodes too.
+        If List_Filter.SelectedNode Is Nothing = False AndAlso List_Filter.SelectedNode.Tag.ToString <> "GR" Then RenameFileToolStripMenuItem_Click(Nothing, Nothing)
+    End Sub
+
     Private Sub NewCodeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCodeToolStripMenuItem.Click
         new_all()
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         SaveFiles()
     End Sub
 
-    Private Sub RenameCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RenameCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameCodeToolStripMenuItem.Click, b_rename.Click
         rename_code()
     End Sub
 
-    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
         remove_code()
     End Sub
 
-    Private Sub InformationToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InformationToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles InformationToolStripMenuItem.Click, AboutToolStripMenuItem.Click
         Dim Talrovik_About As New Talrovik_About
         Talrovik_About.ShowDialog(Me)
     End Sub

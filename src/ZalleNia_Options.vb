@@ -51,7 +51,7 @@ Public Class ZalleNia_Options
         Try
             ' StreamWriter replaces the whole file on every save, so any key not written here is
             ' gone from the file afterwards.
-            Using writer As New IO.StreamWriter(Application.StartupPath & "\Data\Talrovik_Settings.ini")
+            Using writer As New IO.StreamWriter(Application.StartupPath & "\data\Talrovik_Settings.ini")
                 With writer
                     ' Concatenating a Boolean writes "True" or "False", which are the exact
                     ' strings the load step compares against.
