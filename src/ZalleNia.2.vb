@@ -658,53 +658,64 @@ Partial Public Class ZalleNia
     End Sub
 
     ''' <summary>
-    ''' Erases the typed code and puts the snippet in its place: a .txt as text, a .rtf through the
-    ''' clipboard, a .mac as keys. Each <<CODE>> becomes that code's description, and in RTF each
-    ''' [NAME] becomes the RTF snippet NAME.
+    ''' Erases the typed code and puts the snippet in its place: a .mac as keys, a .txt or .rtf
+    ''' through rtf_temp and the clipboard. Each <<CODE>> becomes that code's description, and in
+    ''' RTF each [NAME] becomes the RTF snippet NAME.
     ''' </summary>
     Private Sub Write_Snippet(ByVal itm As ListViewItem)
         Dim full_path As String = itm.SubItems(1).Text
         Dim ext As String = full_path.Remove(0, full_path.Length - 4).ToUpper
+        ' Nothing is read while the snippet is written; the last key of the code first reaches its
+        ' window, so that the whole code is erased.
+        Timerx.Enabled = False
+        Application.DoEvents()
         Try
             SendKeys.SendWait("{BACKSPACE " & itm.Text.Length & "}")
-            If ext = ".RTF" Then
-                rtf_temp.LoadFile(full_path, RichTextBoxStreamType.RichText)
-                For Each li As ListViewItem In list_all.Items
-                    If li.SubItems(1).Text.ToUpper.EndsWith(".RTF") Then Replace_In_Rtf("[" & li.Text.ToUpper & "]", IO.File.ReadAllText(li.SubItems(1).Text), True)
-                Next
-                For Each li As ListViewItem In list_codes.Items
-                    Replace_In_Rtf("<<" & li.Text.ToUpper & ">>", li.SubItems(1).Text.Replace("<br>", vbCrLf), False)
-                Next
-                Dim dobj As New DataObject
-                dobj.SetData(DataFormats.Rtf, rtf_temp.Rtf)
-                dobj.SetData(DataFormats.Text, rtf_temp.Text)
-                Clipboard.SetDataObject(dobj)
-                SendKeys.SendWait("^v")
-            Else
+            If ext = ".MAC" Then
                 Dim s1 As String = IO.File.ReadAllText(full_path)
-                If ext = ".TXT" Then s1 = Keys_Text(s1)
                 For Each li As ListViewItem In list_codes.Items
                     s1 = s1.Replace("<<" & li.Text.ToUpper & ">>", Keys_Text(li.SubItems(1).Text.Replace("<br>", vbCrLf)))
                 Next
                 SendKeys.SendWait(s1)
+            Else
+                Dim dobj As New DataObject
+                If ext = ".RTF" Then
+                    rtf_temp.LoadFile(full_path, RichTextBoxStreamType.RichText)
+                    For Each li As ListViewItem In list_all.Items
+                        If li.SubItems(1).Text.ToUpper.EndsWith(".RTF") Then Replace_In_Rtf("[" & li.Text.ToUpper & "]", IO.File.ReadAllText(li.SubItems(1).Text), True)
+                    Next
+                Else
+                    rtf_temp.LoadFile(full_path, RichTextBoxStreamType.PlainText)
+                End If
+                For Each li As ListViewItem In list_codes.Items
+                    Replace_In_Rtf("<<" & li.Text.ToUpper & ">>", li.SubItems(1).Text.Replace("<br>", vbCrLf), False)
+                Next
+                If ext = ".RTF" Then dobj.SetData(DataFormats.Rtf, rtf_temp.Rtf)
+                dobj.SetData(DataFormats.Text, rtf_temp.Text)
+                Clipboard.SetDataObject(dobj)
+                SendKeys.SendWait("^v")
             End If
             If CK_balloon.Checked Then Icon_down.ShowBalloonTip(1000, "ZalleNia", itm.Text, ToolTipIcon.Info)
         Catch ex As Exception
             MsgBox("Error writing " & itm.Text & ": " & ex.Message, MsgBoxStyle.Critical, "ZalleNia")
         End Try
         text_digit.Text = ""
+        Timerx.Enabled = True
     End Sub
 
     Private Sub Replace_In_Rtf(ByVal key As String, ByVal value As String, ByVal is_rtf As Boolean)
         Dim pos As Integer = rtf_temp.Find(key, 0, RichTextBoxFinds.None)
         Do While pos >= 0
+            ' The key is selected and removed first, then the value goes in at its place.
+            rtf_temp.Select(pos, key.Length)
+            rtf_temp.SelectedText = ""
             If is_rtf Then rtf_temp.SelectedRtf = value Else rtf_temp.SelectedText = value
-            pos = rtf_temp.Find(key, rtf_temp.SelectionStart + rtf_temp.SelectionLength, RichTextBoxFinds.None)
+            pos = rtf_temp.Find(key, rtf_temp.SelectionStart, RichTextBoxFinds.None)
         Loop
     End Sub
 
     ''' <summary>
-    ''' Plain text as SendKeys keys: its key signs in braces and each line break as {ENTER}.
+    ''' Text for a macro: its key signs in braces and each line break as {ENTER}.
     ''' </summary>
     Private Function Keys_Text(ByVal s1 As String) As String
         Dim s2 As String = ""

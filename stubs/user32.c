@@ -4,9 +4,11 @@
  * key is down, the low bit when it went down since the last call for that key. */
 #include <X11/Xlib.h>
 #include <X11/keysym.h>
+#include <pthread.h>
+#include <unistd.h>
 
 static Display *display;
-static unsigned char was_down[256];
+static unsigned char is_down[256], pressed[256];
 
 static KeySym keysym_of(int vkey)
 {
@@ -38,22 +40,47 @@ static KeySym keysym_of(int vkey)
     return NoSymbol;
 }
 
-short GetAsyncKeyState(int vkey)
+/* A thread watches the key state every millisecond, so that a press is kept until it is asked
+ * for, however seldom the program asks. */
+static void *watch(void *unused)
 {
     char keys[32];
-    KeySym sym = keysym_of(vkey);
-    KeyCode code;
-    int down;
+    int vkey;
+    KeyCode codes[256];
+
+    (void)unused;
+    for (vkey = 0; vkey < 256; vkey++) {
+        KeySym sym = keysym_of(vkey);
+        codes[vkey] = sym == NoSymbol ? 0 : XKeysymToKeycode(display, sym);
+    }
+    for (;;) {
+        XQueryKeymap(display, keys);
+        for (vkey = 0; vkey < 256; vkey++) {
+            int now = codes[vkey] && ((keys[codes[vkey] >> 3] >> (codes[vkey] & 7)) & 1);
+            if (now && !is_down[vkey]) __atomic_store_n(&pressed[vkey], 1, __ATOMIC_SEQ_CST);
+            __atomic_store_n(&is_down[vkey], (unsigned char)now, __ATOMIC_SEQ_CST);
+        }
+        usleep(1000);
+    }
+    return NULL;
+}
+
+static void start(void)
+{
+    pthread_t thread;
+
+    display = XOpenDisplay(NULL);
+    if (display) pthread_create(&thread, NULL, watch, NULL);
+}
+
+short GetAsyncKeyState(int vkey)
+{
+    static pthread_once_t once = PTHREAD_ONCE_INIT;
     short state;
 
-    if (!display) display = XOpenDisplay(NULL);
-    if (!display || sym == NoSymbol) return 0;
-    code = XKeysymToKeycode(display, sym);
-    if (!code) return 0;
-    XQueryKeymap(display, keys);
-    down = (keys[code >> 3] >> (code & 7)) & 1;
-    state = down ? (short)0x8000 : 0;
-    if (down && !was_down[vkey & 0xFF]) state |= 1;
-    was_down[vkey & 0xFF] = (unsigned char)down;
+    pthread_once(&once, start);
+    if (!display || vkey < 0 || vkey > 255) return 0;
+    state = __atomic_load_n(&is_down[vkey], __ATOMIC_SEQ_CST) ? (short)0x8000 : 0;
+    if (__atomic_exchange_n(&pressed[vkey], 0, __ATOMIC_SEQ_CST)) state |= 1;
     return state;
 }

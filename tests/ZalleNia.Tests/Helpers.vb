@@ -80,7 +80,8 @@ Friend Module Helpers
         Return s
     End Function
 
-    Friend Sub Xdotool(ByVal args As String)
-        Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False}).WaitForExit()
+    ''' <summary>Types on the display as a person would, while this thread goes on pumping messages.</summary>
+    Friend Sub TypeKeys(ByVal keys As String)
+        Process.Start(New ProcessStartInfo("xdotool", "type --delay 100 " & keys) With {.UseShellExecute = False})
     End Sub
 End Module
