@@ -21,7 +21,7 @@ Public Class KeyboardTests
         TypeKeys("hello")
         Assert.True(WaitFor(Function() main.t_Search.Text = "Hello (world)!"), main.t_Search.Text)
         Assert.Equal("", main.text_digit.Text)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -29,7 +29,7 @@ Public Class KeyboardTests
         Dim main As Global.ZalleNia.ZalleNia = Ready("mk1.mac", "+ab1")
         TypeKeys("mk1")
         Assert.True(WaitFor(Function() main.t_Search.Text = "Ab1"), main.t_Search.Text)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -37,7 +37,7 @@ Public Class KeyboardTests
         Dim main As Global.ZalleNia.ZalleNia = Ready("sig.txt", "Yours, <<NAME>>", "Talrovik_Codes.ini", "NAME|Ann (Lee)")
         TypeKeys("sig")
         Assert.True(WaitFor(Function() main.t_Search.Text = "Yours, Ann (Lee)"), main.t_Search.Text)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -46,7 +46,7 @@ Public Class KeyboardTests
         TypeKeys("outer")
         Assert.True(WaitFor(Function() main.t_Search.Text.Replace(vbLf, "") = "Dear bold Ann"), main.t_Search.Text)
         Assert.Contains("\b", main.rtf_temp.Rtf)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -62,7 +62,7 @@ Public Class KeyboardTests
         Assert.True(WaitFor(Function() main.t_Search.Text = "hello"))
         Pump(500)
         Assert.Equal("hello", main.t_Search.Text)
-        main.Close()
+        main.Dispose()
     End Sub
 
 End Class

@@ -30,7 +30,7 @@ Public Class SnippetTests
         Assert.Equal(2, Node(main, "mc").ImageIndex)
         Assert.Equal(Path.Combine(DataDir, "rt.rtf"), Node(main, "rt").Tag.ToString.Replace("\", "/"))
         Assert.StartsWith("{\rtf", File.ReadAllText(Path.Combine(DataDir, "rt.rtf")))
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -43,7 +43,7 @@ Public Class SnippetTests
         Assert.Equal("Macro", main.Type_file.Text)
         Assert.Equal("abc{ENTER}", main.Box_Data.Text)
         Assert.False(main.Com_Code.Enabled)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -59,7 +59,7 @@ Public Class SnippetTests
         Assert.True(File.Exists(Path.Combine(DataDir, "renamed.txt")))
         Assert.False(File.Exists(Path.Combine(DataDir, "old.txt")))
         Assert.NotNull(Node(main, "renamed"))
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -71,7 +71,7 @@ Public Class SnippetTests
         main.DeleteToolStripMenuItem.PerformClick()
         Assert.False(File.Exists(Path.Combine(DataDir, "gone.txt")))
         Assert.Null(Node(main, "gone"))
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -85,7 +85,7 @@ Public Class SnippetTests
         Assert.Null(Node(main, "beta"))
         main.b_cancel.PerformClick()
         Assert.NotNull(Node(main, "beta"))
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class SnippetTests
         main.RenameGroupToolStripMenuItem1.PerformClick()
         Assert.Equal("Home", Node(main, "one").Parent.Text)
         Assert.Contains("(LOCAL)\one.txt|Home", File.ReadAllText(Path.Combine(DataDir, "Talrovik_Groups.ini")).Replace("/", "\"))
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -127,7 +127,7 @@ Public Class SnippetTests
         Assert.Equal("<<SIGN>>", main.Code_list_Text.DropDownItems(0).Text)
         Assert.Equal("<<SIGN>>", main.Code_list_macro.DropDownItems(0).Text)
         Assert.Equal("Best regards", main.list_codes.Items(0).SubItems(1).Text)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -147,7 +147,7 @@ Public Class SnippetTests
         Assert.Contains("Path_user|" & user, File.ReadAllText(Path.Combine(DataDir, "Talrovik_Settings.ini")))
         Assert.Equal(5, Node(main, "mine").ImageIndex)
         Assert.Equal(1, main.list_all.Items.Count)
-        main.Close()
+        main.Dispose()
     End Sub
 
     <Fact>
@@ -161,7 +161,7 @@ Public Class SnippetTests
         Save(main, "Text File", "", "x")
         Assert.Contains("Insert Code", message)
         Assert.Empty(Directory.GetFiles(DataDir, "*.txt"))
-        main.Close()
+        main.Dispose()
     End Sub
 
 End Class
