@@ -151,6 +151,33 @@ Public Class SnippetTests
     End Sub
 
     <Fact>
+    Public Sub RtfTextTakesTheToolbarFormatting()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        main.Type_file.Text = "RTF File"
+        main.Box_Data.Text = "word"
+        main.Box_Data.SelectAll()
+        main.font_B.PerformClick()
+        Assert.Contains("\b", main.Box_Data.Rtf)
+        main.font_aL2.PerformClick()
+        Assert.Equal(HorizontalAlignment.Center, main.Box_Data.SelectionAlignment)
+        main.font_size.SelectedItem = "20"
+        Assert.Contains("\fs40", main.Box_Data.Rtf)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub HideSendsTheWindowToTheTrayAndOpenBringsItBack()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        main.XToolStripMenuItem.PerformClick()
+        Assert.True(WaitFor(Function() Not main.Visible))
+        main.OpenToolStripMenuItem.PerformClick()
+        Assert.True(main.Visible)
+        Pump(100)
+        Assert.True(main.Visible)
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutACodeAsksForOne()
         Dim main As Global.ZalleNia.ZalleNia = OpenMain()
         Dim message As String = ""

@@ -57,6 +57,7 @@ Public Class StartTests
         Next
         Dim ended As Boolean = program.HasExited
         If Not ended Then program.Kill()
+        FreshStart()
         Assert.True(ended, String.Join(",", seen))
         ' A message, the licence dialog, the message again after it, then the end.
         Assert.Equal("ZalleNia", seen.First)
