@@ -164,10 +164,8 @@ Partial Public Class ZalleNia
     End Sub
     Private Sub Add_rtf_in_selection(ByVal str1 As String)
         Box_Data.Select()
-        ' SendKeys types into the focused control, hence Box_Data.Select first. The text is read
-        ' as key syntax, so + ^ % ~ ( ) { } in a code name act as keys or modifiers, not literal
-        ' characters.
-        SendKeys.Send(str1)
+        ' The text goes in at the caret, in place of any selection, as typed text would.
+        Box_Data.SelectedText = str1
     End Sub
 
     '*****************************************
@@ -175,13 +173,16 @@ Partial Public Class ZalleNia
     Private Sub CK_key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CK_key.Click, en_KR.Click
         state_icon()
     End Sub
-    Private Sub NIC1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Icon_down.MouseDoubleClick
+    Private Sub NIC1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Icon_down.MouseDoubleClick, Icon_Disabled.MouseDoubleClick
         ' The flag flips on every double-click, but only the turn to True restores the window; the
         ' other double-clicks change nothing visible.
         VISUAL_FORM = Not VISUAL_FORM
         If VISUAL_FORM Then
             Me.Visible = True
             Me.WindowState = FormWindowState.Normal
+            ' Under Mono, showing a minimized form raises Resize while it is still minimized,
+            ' which clears the flag.
+            VISUAL_FORM = True
             Me.Select()
         End If
     End Sub
@@ -220,6 +221,8 @@ Partial Public Class ZalleNia
         Com_Code.Text = ""
         Box_Data.Text = ""
         Type_file.Text = ""
+        ' Mono keeps the type chosen before when only the text is emptied.
+        Type_file.SelectedIndex = -1
         Com_Code.Enabled = True
         Type_file.Enabled = True
         Type_file.Focus()
@@ -388,7 +391,7 @@ Partial Public Class ZalleNia
     Private Sub Set_box_color() ' creating bit map and cluster colors
         Box_Data.SelectionColor = Font_Color.Color
         'create bit map
-        Dim bmp As New Bitmap(16, 16, PixelFormat.Format48bppRgb)
+        Dim bmp As New Bitmap(16, 16, PixelFormat.Format32bppArgb)
         For x As Int32 = 0 To 15
             For y As Int32 = 0 To 15
                 bmp.SetPixel(x, y, Color.Black) 'Drop in button size black dot

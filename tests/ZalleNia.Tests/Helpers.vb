@@ -14,8 +14,12 @@ Friend Module Helpers
         Registry.LocalMachine.DeleteSubKeyTree("Software\\Microsoft\\Wabbe", False)
     End Sub
 
-    Friend Function OpenMain() As Global.ZalleNia.ZalleNia
+    ''' <summary>The main window, over a data folder that holds these files (name, text, ...).</summary>
+    Friend Function OpenMain(ByVal ParamArray files() As String) As Global.ZalleNia.ZalleNia
         FreshStart()
+        For i As Integer = 0 To files.Length - 1 Step 2
+            File.WriteAllText(Path.Combine(DataDir, files(i)), files(i + 1))
+        Next
         Dim f As New Global.ZalleNia.ZalleNia
         f.Show()
         Pump(200)

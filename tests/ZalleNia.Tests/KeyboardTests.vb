@@ -2,13 +2,8 @@ Public Class KeyboardTests
 
     ' A snippet file in the Local folder, then the main window with focus in its Search box.
     Private Shared Function Ready(ByVal ParamArray files() As String) As Global.ZalleNia.ZalleNia
-        FreshStart()
-        For i As Integer = 0 To files.Length - 1 Step 2
-            File.WriteAllText(Path.Combine(DataDir, files(i)), files(i + 1))
-        Next
-        Dim main As New Global.ZalleNia.ZalleNia
-        main.Show()
-        Pump(300)
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain(files)
+        Pump(100)
         main.Activate()
         main.t_Search.Focus()
         Pump(300)

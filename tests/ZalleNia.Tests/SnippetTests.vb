@@ -178,6 +178,57 @@ Public Class SnippetTests
     End Sub
 
     <Fact>
+    Public Sub MinimizeSendsTheWindowToTheTrayAndOpenBringsItBack()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        main.WindowState = FormWindowState.Minimized
+        Assert.True(WaitFor(Function() Not main.Visible))
+        main.OpenToolStripMenuItem.PerformClick()
+        Pump(300)
+        Assert.True(main.Visible)
+        Assert.Equal(FormWindowState.Normal, main.WindowState)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub AfterNewTheTypeChosenBeforeEnablesTheEditorAgain()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        main.Type_file.SelectedItem = "RTF File"
+        main.BR_NEW.PerformClick()
+        main.Type_file.SelectedItem = "RTF File"
+        Assert.Equal("RTF File", main.Type_file.Text)
+        Assert.True(main.Box_Data.Enabled)
+        Assert.True(main.Toolbar_RTF.Enabled)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TheColorButtonColoursTheSelectedText()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        main.Type_file.SelectedItem = "RTF File"
+        main.Box_Data.Text = "red word"
+        main.Box_Data.Select(0, 3)
+        main.Font_Color.Color = Color.Red
+        Answer(Sub(f) Click(f, "OK"))
+        main.b_font_Select1.PerformClick()
+        Assert.Equal(Color.Red.ToArgb, main.Box_Data.SelectionColor.ToArgb)
+        Assert.Contains("\red255\green0\blue0", main.Box_Data.Rtf)
+        Assert.Equal(Color.Red.ToArgb, DirectCast(main.b_font_Select1.Image, Bitmap).GetPixel(8, 8).ToArgb)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub InsertCodeAndInsertRtfInsidePutTheirTextAtTheCaret()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain("Talrovik_Codes.ini", "SIG|Best regards", "name.rtf", "{\rtf1\ansi x}")
+        main.Type_file.SelectedItem = "RTF File"
+        main.Box_Data.Text = "ab"
+        main.Box_Data.Select(1, 0)
+        main.CodeList.DropDownItems(0).PerformClick()
+        main.Talrovik_list.DropDownItems(0).PerformClick()
+        Assert.Equal("a<<SIG>>[NAME]b", main.Box_Data.Text)
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub SaveWithoutACodeAsksForOne()
         Dim main As Global.ZalleNia.ZalleNia = OpenMain()
         Dim message As String = ""
