@@ -21,6 +21,8 @@ Public Class Talrovik_Codes
             Do While x.Peek >= 0
                 codide = x.ReadLine()
                 Dim pos As Integer = InStr(codide, "|")
+                ' A line without "|", such as a blank one, is skipped.
+                If pos = 0 Then Continue Do
                 Dim w As String = codide.Remove(pos - 1, codide.Length - pos + 1)
                 codide = codide.Remove(0, pos)
                 Dim li As System.Windows.Forms.ListViewItem = list_codes.Items.Add(w.ToUpper)
@@ -101,6 +103,8 @@ Public Class Talrovik_Codes
             Dim s As String = nf1.Text
             s = s.Replace("<", "")
             s = s.Replace(">", "")
+            ' "|" parts the code from its description in Talrovik_Codes.ini.
+            s = s.Replace("|", "")
             nf1.Text = s
         End If
     End Sub

@@ -13,6 +13,8 @@ Module Talrovik_general
             Do While x.Peek >= 0
                 codide = x.ReadLine()
                 Dim pos As Integer = InStr(codide, "|")
+                ' A line without "|", such as a blank one, is skipped.
+                If pos = 0 Then Continue Do
                 key = codide.Remove(pos - 1, codide.Length - pos + 1)
                 codide = codide.Remove(0, pos)
 

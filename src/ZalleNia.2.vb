@@ -13,6 +13,7 @@ Partial Public Class ZalleNia
     Dim talrovik_path1 As String
     Dim talrovik_path2 As String
     Dim talrovik_path3 As String
+    Dim Showing_font As Boolean
 
     ''' <summary>
     ''' Lists the .txt, .rtf and .mac files of one folder in list_all. An empty path is skipped
@@ -363,6 +364,8 @@ Partial Public Class ZalleNia
     End Sub
     '''''''''''BOTONES CONFIG BOX/////////////////////
     Sub Set_Font_in_Box()
+        ' While Set_Font shows the selection's formatting, nothing is written back onto it.
+        If Showing_font Then Exit Sub
         Dim num As Integer
         If font_size.SelectedItem Is Nothing Then
             ' With no size chosen the box's own size is kept; a size of 0 makes no font.
@@ -405,14 +408,15 @@ Partial Public Class ZalleNia
         b_font_Select1.Image = bmp 'Assign Image to Button
     End Sub
     Sub Set_Font()
+        Showing_font = True
         Try
             ' SelectionFont is Nothing when the selection mixes fonts, and the exception that
             ' follows lands in the Catch, which blanks the font controls. The size is rounded to
             ' an Integer string to match the font_size items, e.g. 11.5 becomes "12".
             Dim digits As String = CInt(Box_Data.SelectionFont.Size).ToString
 
-            ' Assigning SelectedItem raises SelectedIndexChanged, which calls Set_Font_in_Box and
-            ' applies the toolbar's current settings back onto the selection.
+            ' Assigning SelectedItem raises SelectedIndexChanged, whose Set_Font_in_Box does nothing
+            ' here.
             font_Type.SelectedItem = Box_Data.SelectionFont.Name
             font_size.SelectedItem = digits
             font_B.Checked = Box_Data.SelectionFont.Bold
@@ -435,6 +439,7 @@ Partial Public Class ZalleNia
             font_I.Checked = False
             font_U.Checked = False
         End Try
+        Showing_font = False
     End Sub
     Private Sub font_size_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles font_size.SelectedIndexChanged
         Set_Font_in_Box()
@@ -591,10 +596,10 @@ Partial Public Class ZalleNia
     Private Sub B_search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_search.Click
         update_filter()
     End Sub
-    Private Sub t_Search_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_Search.KeyPress
-        ' KeyPress fires before the text box changes, so on Backspace the filter still sees the
-        ' text from before the deletion.
-        If e.KeyChar = Chr(13) Or Asc(e.KeyChar) = 8 Then update_filter()
+    Private Sub t_Search_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_Search.KeyUp
+        ' KeyUp comes after the text box has changed, so on Backspace the filter sees the text
+        ' without the deleted character.
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Back Then update_filter()
     End Sub
     Private Sub b_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cancel.Click
         t_Search.Text = ""

@@ -126,9 +126,9 @@ Partial Public Class ZalleNia
 
                     ' Each line is "path|group", split at the first "|". For example,
                     ' "(USER)\a.txt|Work" has "|" at 13, which gives path "(USER)\a.txt" and group
-                    ' "Work". A line without "|" makes Remove throw, and the empty Catch stops
-                    ' reading there, keeping the entries already added.
+                    ' "Work". A line without "|", such as a blank one, is skipped.
                     posicion = InStr(TXTX, "|")
+                    If posicion = 0 Then Continue Do
                     Name_group = TXTX.Remove((posicion - 1), TXTX.Length - (posicion) + 1)
                     TXTX = TXTX.Remove(0, posicion)
 

@@ -30,7 +30,11 @@ Public Class ZalleNia_Rename
         If IO.File.Exists(t_path2.Text) = True Then
             MsgBox("This Code exist!!!", MsgBoxStyle.Critical, "Attention!!!!")
         Else
-            IO.File.Move(t_path.Text, t_path2.Text)
+            Try
+                IO.File.Move(t_path.Text, t_path2.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Attention!!!!")
+            End Try
         End If
         Me.Close()
     End Sub

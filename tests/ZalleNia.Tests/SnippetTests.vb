@@ -90,7 +90,7 @@ Public Class SnippetTests
 
     <Fact>
     Public Sub ASnippetMovesToANewGroupAndTheGroupIsRenamed()
-        Dim main As Global.ZalleNia.ZalleNia = OpenMain()
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain("old.txt", "x", "Talrovik_Groups.ini", vbLf & "(LOCAL)" & Path.DirectorySeparatorChar & "old.txt|Old" & vbLf)
         Save(main, "Text File", "one", "x")
         Save(main, "Text File", "two", "x")
         main.List_Filter.SelectedNode = Node(main, "one")
@@ -108,6 +108,7 @@ Public Class SnippetTests
                End Sub)
         main.RenameGroupToolStripMenuItem1.PerformClick()
         Assert.Equal("Home", Node(main, "one").Parent.Text)
+        Assert.Equal("Old", Node(main, "old").Parent.Text)
         Assert.Contains("(LOCAL)\one.txt|Home", File.ReadAllText(Path.Combine(DataDir, "Talrovik_Groups.ini")).Replace("/", "\"))
         main.Dispose()
     End Sub
@@ -154,14 +155,20 @@ Public Class SnippetTests
     Public Sub RtfTextTakesTheToolbarFormatting()
         Dim main As Global.ZalleNia.ZalleNia = OpenMain()
         main.Type_file.Text = "RTF File"
-        main.Box_Data.Text = "word"
-        main.Box_Data.SelectAll()
+        ' No size is chosen yet.
+        main.font_I.PerformClick()
+        Assert.True(main.font_I.Checked)
+        main.Box_Data.Text = "word rest"
+        main.Box_Data.Select(0, 4)
         main.font_B.PerformClick()
         Assert.Contains("\b", main.Box_Data.Rtf)
         main.font_aL2.PerformClick()
         Assert.Equal(HorizontalAlignment.Center, main.Box_Data.SelectionAlignment)
         main.font_size.SelectedItem = "20"
         Assert.Contains("\fs40", main.Box_Data.Rtf)
+        ' Selecting other text shows its formatting and leaves it as it is.
+        main.Box_Data.Select(5, 4)
+        Assert.False(main.Box_Data.SelectionFont.Bold)
         main.Dispose()
     End Sub
 
@@ -218,13 +225,13 @@ Public Class SnippetTests
 
     <Fact>
     Public Sub InsertCodeAndInsertRtfInsidePutTheirTextAtTheCaret()
-        Dim main As Global.ZalleNia.ZalleNia = OpenMain("Talrovik_Codes.ini", "SIG|Best regards", "name.rtf", "{\rtf1\ansi x}")
+        Dim main As Global.ZalleNia.ZalleNia = OpenMain("Talrovik_Codes.ini", "S+(G)|Best regards", "name.rtf", "{\rtf1\ansi x}")
         main.Type_file.SelectedItem = "RTF File"
         main.Box_Data.Text = "ab"
         main.Box_Data.Select(1, 0)
         main.CodeList.DropDownItems(0).PerformClick()
         main.Talrovik_list.DropDownItems(0).PerformClick()
-        Assert.Equal("a<<SIG>>[NAME]b", main.Box_Data.Text)
+        Assert.Equal("a<<S+(G)>>[NAME]b", main.Box_Data.Text)
         main.Dispose()
     End Sub
 
