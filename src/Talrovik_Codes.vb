@@ -13,22 +13,22 @@ Public Class Talrovik_Codes
     ''' Code menus and the expansion.
     ''' </summary>
     Friend Shared Sub Load_File_Desc(ByVal list_codes As ListView)
-        Dim codide As String = ""
+        Dim line As String = ""
         list_codes.Items.Clear()
         Try
 
-            Dim x As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Codes.ini")
-            Do While x.Peek >= 0
-                codide = x.ReadLine()
-                Dim pos As Integer = InStr(codide, "|")
+            Dim reader As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Codes.ini")
+            Do While reader.Peek >= 0
+                line = reader.ReadLine()
+                Dim pos As Integer = InStr(line, "|")
                 ' A line without "|", such as a blank one, is skipped.
                 If pos = 0 Then Continue Do
-                Dim w As String = codide.Remove(pos - 1, codide.Length - pos + 1)
-                codide = codide.Remove(0, pos)
-                Dim li As System.Windows.Forms.ListViewItem = list_codes.Items.Add(w.ToUpper)
-                li.SubItems.Add(codide)
+                Dim code As String = line.Remove(pos - 1, line.Length - pos + 1)
+                line = line.Remove(0, pos)
+                Dim li As System.Windows.Forms.ListViewItem = list_codes.Items.Add(code.ToUpper)
+                li.SubItems.Add(line)
             Loop
-            x.Close()
+            reader.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -62,15 +62,15 @@ Public Class Talrovik_Codes
         s = s.Replace(vbCrLf, "<br>")
         nf1.Text = nf1.Text.ToUpper
 
-        Dim f As Boolean = False
+        Dim found As Boolean = False
         For conta = 0 To list_codes.Items.Count - 1
             If nf1.Text.ToUpper = list_codes.Items(conta).SubItems(0).Text.ToUpper Then
                 list_codes.Items(conta).SubItems(1).Text = s
-                f = True
+                found = True
                 Exit For
             End If
         Next
-        If f = False Then
+        If found = False Then
             Dim myitem As New ListViewItem()
             myitem = list_codes.Items.Add(nf1.Text)
             myitem.SubItems.Add(s)

@@ -1,9 +1,9 @@
 Public Class Talrovik_Groups
 
     Private Sub b_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_ok.Click
-        bbok()
+        accept_group()
     End Sub
-    Public Sub bbok()
+    Public Sub accept_group()
         If ListBox1.SelectedItems.Count > 0 Then
             Talrovik_general.SelectedGroup = ListBox1.SelectedItems.Item(0).ToString()
             Me.Close()
@@ -24,7 +24,7 @@ Public Class Talrovik_Groups
         ' The form sets no AcceptButton, so Enter pressed in the list is caught here to act like
         ' OK.
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
-            bbok()
+            accept_group()
         End If
     End Sub
 

@@ -4,27 +4,27 @@ Imports Microsoft.Win32
 Module Talrovik_general
     Public SelectedGroup As String
 
-    Public Function Load_Settings_Ini(ByVal vx As String) As String
-        Dim codide As String = ""
+    Public Function Load_Settings_Ini(ByVal setting As String) As String
+        Dim line As String = ""
         Dim key As String
         Dim valore As String = ""
         Try
-            Dim x As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Settings.ini")
-            Do While x.Peek >= 0
-                codide = x.ReadLine()
-                Dim pos As Integer = InStr(codide, "|")
+            Dim reader As System.IO.StreamReader = System.IO.File.OpenText(Application.StartupPath & "\data\Talrovik_Settings.ini")
+            Do While reader.Peek >= 0
+                line = reader.ReadLine()
+                Dim pos As Integer = InStr(line, "|")
                 ' A line without "|", such as a blank one, is skipped.
                 If pos = 0 Then Continue Do
-                key = codide.Remove(pos - 1, codide.Length - pos + 1)
-                codide = codide.Remove(0, pos)
+                key = line.Remove(pos - 1, line.Length - pos + 1)
+                line = line.Remove(0, pos)
 
-                If key = vx Then
-                    valore = codide
+                If key = setting Then
+                    valore = line
                     Exit Do
                 End If
             Loop
 
-            x.Close()
+            reader.Close()
         Catch ex As Exception
         End Try
 

@@ -174,7 +174,7 @@ Partial Public Class ZalleNia
     Private Sub CK_key_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CK_key.Click, en_KR.Click
         state_icon()
     End Sub
-    Private Sub NIC1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Icon_down.MouseDoubleClick, Icon_Disabled.MouseDoubleClick
+    Private Sub Icon_down_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Icon_down.MouseDoubleClick, Icon_Disabled.MouseDoubleClick
         ' The flag flips on every double-click, but only the turn to True restores the window; the
         ' other double-clicks change nothing visible.
         VISUAL_FORM = Not VISUAL_FORM
@@ -189,7 +189,7 @@ Partial Public Class ZalleNia
     End Sub
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         VISUAL_FORM = False
-        NIC1_MouseDoubleClick(sender, Nothing)
+        Icon_down_MouseDoubleClick(sender, Nothing)
     End Sub
     Private Sub state_icon()
         CK_key.Checked = Not CK_key.Checked
@@ -456,7 +456,7 @@ Partial Public Class ZalleNia
             Box_Data.SelectionIndent -= 50
         End If
     End Sub
-    Private Sub b_font_Select1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_font_Select1.Click
+    Private Sub b_font_Select1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_font_Select1.Click
         Font_Color.ShowDialog()
         Set_box_color()
     End Sub

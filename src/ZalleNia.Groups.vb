@@ -107,12 +107,12 @@ Partial Public Class ZalleNia
     Private Sub Load_File_Group()
         Dim posicion As Integer
         Dim i As Integer
-        Dim M As Boolean
+        Dim listed As Boolean
 
-        Dim TXTX As String = ""
+        Dim line As String = ""
 
-        Dim ITMPA As ListViewItem
-        Dim Name_group As String
+        Dim itm As ListViewItem
+        Dim full_path As String
 
         List_Group.Items.Clear()
 
@@ -122,24 +122,24 @@ Partial Public Class ZalleNia
                 Dim fic As StreamReader = File.OpenText(Application.StartupPath & "\data\" & "Talrovik_Groups.ini")
                 Do While (fic.Peek() >= 0)
 
-                    TXTX = fic.ReadLine
+                    line = fic.ReadLine
 
                     ' Each line is "path|group", split at the first "|". For example,
                     ' "(USER)\a.txt|Work" has "|" at 13, which gives path "(USER)\a.txt" and group
                     ' "Work". A line without "|", such as a blank one, is skipped.
-                    posicion = InStr(TXTX, "|")
+                    posicion = InStr(line, "|")
                     If posicion = 0 Then Continue Do
-                    Name_group = TXTX.Remove((posicion - 1), TXTX.Length - (posicion) + 1)
-                    TXTX = TXTX.Remove(0, posicion)
+                    full_path = line.Remove((posicion - 1), line.Length - (posicion) + 1)
+                    line = line.Remove(0, posicion)
 
-                    Name_group = Name_group.Replace("(LOCAL)", talrovik_path1)
-                    Name_group = Name_group.Replace("(USER)", talrovik_path2)
-                    Name_group = Name_group.Replace("(GROUP)", talrovik_path3)
+                    full_path = full_path.Replace("(LOCAL)", talrovik_path1)
+                    full_path = full_path.Replace("(USER)", talrovik_path2)
+                    full_path = full_path.Replace("(GROUP)", talrovik_path3)
                     ' Entries whose file no longer exists are dropped. The next save removes them
                     ' from the ini.
-                    If File.Exists(Name_group) Then
-                        ITMPA = List_Group.Items.Add(Name_group)
-                        ITMPA.SubItems.Add(TXTX)
+                    If File.Exists(full_path) Then
+                        itm = List_Group.Items.Add(full_path)
+                        itm.SubItems.Add(line)
                     End If
 
                 Loop
@@ -156,17 +156,17 @@ Partial Public Class ZalleNia
         ' "Standard".
         For i = 0 To list_all.Items.Count - 1
 
-            M = False
+            listed = False
             For v = 0 To List_Group.Items.Count - 1
 
-                If list_all.Items(i).SubItems(1).Text = List_Group.Items(v).SubItems(0).Text Then M = True
+                If list_all.Items(i).SubItems(1).Text = List_Group.Items(v).SubItems(0).Text Then listed = True
 
             Next v
 
-            If M = False Then
+            If listed = False Then
 
-                ITMPA = List_Group.Items.Add(list_all.Items(i).SubItems(1).Text)
-                ITMPA.SubItems.Add("Standard")
+                itm = List_Group.Items.Add(list_all.Items(i).SubItems(1).Text)
+                itm.SubItems.Add("Standard")
 
             End If
 
@@ -249,18 +249,18 @@ Partial Public Class ZalleNia
 
     Private Sub senttoNewGroupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles senttoNewGroupToolStripMenuItem1.Click
 
-        Dim rename_code As String
+        Dim group_name As String
         ' InputBox returns "" on Cancel as well as on empty input, and both leave the groups
         ' unchanged.
-        rename_code = InputBox("Insert New Group Name", "", "")
-        If rename_code = "" Then Exit Sub
+        group_name = InputBox("Insert New Group Name", "", "")
+        If group_name = "" Then Exit Sub
 
         For i = 0 To List_Group.Items.Count - 1
 
             ' Only the first entry for this file path is moved to the new group.
             If List_Group.Items(i).SubItems(0).Text = List_Filter.SelectedNode.Tag.ToString Then
 
-                List_Group.Items(i).SubItems(1).Text = rename_code
+                List_Group.Items(i).SubItems(1).Text = group_name
                 Save_Groups()
                 update_filter()
 
@@ -305,14 +305,14 @@ Partial Public Class ZalleNia
 
     Private Sub RenameGroupToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RenameGroupToolStripMenuItem1.Click
 
-        Dim rename_code As String
-        rename_code = InputBox("Rename Group :" & List_Filter.SelectedNode.Text, "", "")
-        If rename_code = "" Then Exit Sub
+        Dim group_name As String
+        group_name = InputBox("Rename Group :" & List_Filter.SelectedNode.Text, "", "")
+        If group_name = "" Then Exit Sub
 
         For i = 0 To List_Group.Items.Count - 1
             ' Every entry in the old group is renamed. Renaming to the name of an existing group
             ' merges the two.
-            If List_Group.Items(i).SubItems(1).Text = List_Filter.SelectedNode.Text Then List_Group.Items(i).SubItems(1).Text = rename_code
+            If List_Group.Items(i).SubItems(1).Text = List_Filter.SelectedNode.Text Then List_Group.Items(i).SubItems(1).Text = group_name
         Next i
 
         Save_Groups()
@@ -508,7 +508,7 @@ Partial Public Class ZalleNia
         remove_code()
     End Sub
 
-    Private Sub InformationToolStripMenuItem_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles InformationToolStripMenuItem.Click, AboutToolStripMenuItem.Click
+    Private Sub InformationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InformationToolStripMenuItem.Click, AboutToolStripMenuItem.Click
         Dim Talrovik_About As New Talrovik_About
         Talrovik_About.ShowDialog(Me)
     End Sub

@@ -22,9 +22,9 @@ Public Class ZalleNia_Rename
         Dim extension As String = Path
         ' The last four characters are kept as the extension.
         extension = extension.Remove(0, extension.Length - 4)
-        Dim A As Integer = 4 + t_Code1.Text.Length
+        Dim tail_length As Integer = 4 + t_Code1.Text.Length
         ' t_path must end with t_Code1 plus the four-character extension; shorter text throws.
-        Path = Path.Remove(Path.Length - A, A)
+        Path = Path.Remove(Path.Length - tail_length, tail_length)
         Path = Path & t_Code2.Text & extension
         t_path2.Text = Path
         If IO.File.Exists(t_path2.Text) = True Then
