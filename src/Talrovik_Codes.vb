@@ -71,8 +71,7 @@ Public Class Talrovik_Codes
             End If
         Next
         If found = False Then
-            Dim myitem As New ListViewItem()
-            myitem = list_codes.Items.Add(nf1.Text)
+            Dim myitem As ListViewItem = list_codes.Items.Add(nf1.Text)
             myitem.SubItems.Add(s)
         End If
 
@@ -112,9 +111,7 @@ Public Class Talrovik_Codes
     Private Sub list_codes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles list_codes.SelectedIndexChanged
         If list_codes.SelectedItems.Count Then
             nf1.Text = list_codes.SelectedItems(0).SubItems(0).Text
-            Dim s As String = list_codes.SelectedItems(0).SubItems(1).Text
-
-            nf2.Text = s
+            nf2.Text = list_codes.SelectedItems(0).SubItems(1).Text
 
         End If
     End Sub

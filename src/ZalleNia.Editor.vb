@@ -135,12 +135,10 @@ Partial Public Class ZalleNia
     Private Sub Press_button(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' For a ToolStripButton, ToString returns its Text, so the key code shown on the button is
         ' what gets inserted.
-        Dim B1 As String = sender.ToString
-        Add_Text_in_selection(B1)
+        Add_Text_in_selection(sender.ToString)
     End Sub
     Private Sub Press_button_code(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim B1 As String = sender.ToString
-        Add_rtf_in_selection(B1)
+        Add_rtf_in_selection(sender.ToString)
     End Sub
     Private Sub CTRLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CTRLToolStripMenuItem.Click
         ' ^, + and % are the SendKeys prefixes for Ctrl, Shift and Alt; they apply to the key that
@@ -288,7 +286,7 @@ Partial Public Class ZalleNia
         remove_code()
     End Sub
     Public Sub remove_code()
-        If List_Filter.SelectedNode Is Nothing = False Then
+        If List_Filter.SelectedNode IsNot Nothing Then
 
             ' Each tree node's Tag holds the full file path. The file is deleted only if it still
             ' exists and the user answers Yes.
@@ -373,8 +371,6 @@ Partial Public Class ZalleNia
         Else
             num = font_size.SelectedItem
         End If
-        Dim fancy As Font
-        Dim tam As Single = num
         Dim style As FontStyle
         Dim typ As String
         If font_Type.SelectedItem Is Nothing Then
@@ -388,8 +384,7 @@ Partial Public Class ZalleNia
         If font_B.Checked Then style = style Xor FontStyle.Bold
         If font_I.Checked Then style = style Xor FontStyle.Italic
         If font_U.Checked Then style = style Xor FontStyle.Underline
-        fancy = New Font(typ, tam, style)
-        Box_Data.SelectionFont = fancy
+        Box_Data.SelectionFont = New Font(typ, num, style)
     End Sub
     Private Sub Set_box_color() ' creating bit map and cluster colors
         Box_Data.SelectionColor = Font_Color.Color

@@ -18,11 +18,9 @@ Partial Public Class ZalleNia
     Private Sub List_Filter_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles List_Filter.AfterSelect
 
         Try
-            Dim SSS As Boolean
             If BR_SAVE.BackColor = Color.Yellow Then
 
-                SSS = (MessageBox.Show("Do you want to save the changes?", "ZalleNia ", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes)
-                If SSS Then
+                If MessageBox.Show("Do you want to save the changes?", "ZalleNia ", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
                     SaveFiles()
                 Else
                     BR_SAVE.BackColor = Color.Transparent
@@ -35,11 +33,9 @@ Partial Public Class ZalleNia
             Dim Type_name As String = ""
             ' A node tagged "GR" is a group heading. Any other tag holds the full path of a
             ' snippet file.
-            SSS = (List_Filter.SelectedNode Is Nothing = False)
-            If SSS Then
+            If List_Filter.SelectedNode IsNot Nothing Then
                 File_name = List_Filter.SelectedNode.Tag.ToString
-                SSS = (File_name = "GR")
-                If SSS Then
+                If File_name = "GR" Then
                     new_all()
                     BR_SAVE.BackColor = Color.Transparent
                     Exit Sub
@@ -47,45 +43,31 @@ Partial Public Class ZalleNia
                 ' Image indexes come in threes, and index mod 3 sets the type: 0 plain text, 1
                 ' RTF, 2 macro. An index outside 0 to 8 leaves Type_name empty, so no file loads
                 ' and Box_Data keeps its old content.
-                SSS = List_Filter.SelectedNode.ImageIndex = 0
-                If SSS Then Type_name = "Text File"
-                SSS = ((List_Filter.SelectedNode.ImageIndex = 1))
-                If SSS Then Type_name = "RTF File"
-                SSS = List_Filter.SelectedNode.ImageIndex = 2
-                If SSS Then Type_name = "Macro"
-                SSS = List_Filter.SelectedNode.ImageIndex = 3
-                If SSS Then Type_name = "Text File"
-                SSS = (List_Filter.SelectedNode.ImageIndex = 4)
-                If SSS Then Type_name = "RTF File"
-                SSS = List_Filter.SelectedNode.ImageIndex = 5
-                If SSS Then Type_name = "Macro"
-                SSS = List_Filter.SelectedNode.ImageIndex = 6
-                If SSS Then Type_name = "Text File"
-                SSS = (List_Filter.SelectedNode.ImageIndex = 7)
-                If SSS Then Type_name = "RTF File"
-                SSS = List_Filter.SelectedNode.ImageIndex = 8
-                If SSS Then Type_name = "Macro"
+                If List_Filter.SelectedNode.ImageIndex = 0 Then Type_name = "Text File"
+                If List_Filter.SelectedNode.ImageIndex = 1 Then Type_name = "RTF File"
+                If List_Filter.SelectedNode.ImageIndex = 2 Then Type_name = "Macro"
+                If List_Filter.SelectedNode.ImageIndex = 3 Then Type_name = "Text File"
+                If List_Filter.SelectedNode.ImageIndex = 4 Then Type_name = "RTF File"
+                If List_Filter.SelectedNode.ImageIndex = 5 Then Type_name = "Macro"
+                If List_Filter.SelectedNode.ImageIndex = 6 Then Type_name = "Text File"
+                If List_Filter.SelectedNode.ImageIndex = 7 Then Type_name = "RTF File"
+                If List_Filter.SelectedNode.ImageIndex = 8 Then Type_name = "Macro"
                 Com_Code.Text = List_Filter.SelectedNode.Text
                 Com_Code.Enabled = False
                 Type_file.Text = Type_name
                 Type_file.Enabled = False
 
 
-                SSS = (Type_name = "Text File")
-                If SSS Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.PlainText)
-                SSS = (Type_name = "RTF File")
-                If SSS Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.RichText)
-                SSS = (Type_name = "Macro")
-                If SSS Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.PlainText)
+                If Type_name = "Text File" Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.PlainText)
+                If Type_name = "RTF File" Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.RichText)
+                If Type_name = "Macro" Then Box_Data.LoadFile(File_name, RichTextBoxStreamType.PlainText)
 
                 ' Local is the default. The Group test runs after the User test, so a path that
                 ' contains both roots is shown as Group.
                 Save_IN.Text = "Local"
 
-                SSS = (InStr("-" & File_name, talrovik_path2) <> 0)
-                If SSS Then Save_IN.Text = "User"
-                SSS = (InStr("-" & File_name, talrovik_path3) <> 0)
-                If SSS Then Save_IN.Text = "Group"
+                If InStr("-" & File_name, talrovik_path2) <> 0 Then Save_IN.Text = "User"
+                If InStr("-" & File_name, talrovik_path3) <> 0 Then Save_IN.Text = "Group"
                 Save_IN.Enabled = False
 
                 ' The mark is cleared only after LoadFile succeeds. Loading the file does not
@@ -129,7 +111,7 @@ Partial Public Class ZalleNia
                     ' "Work". A line without "|", such as a blank one, is skipped.
                     posicion = InStr(line, "|")
                     If posicion = 0 Then Continue Do
-                    full_path = line.Remove((posicion - 1), line.Length - (posicion) + 1)
+                    full_path = line.Remove(posicion - 1, line.Length - posicion + 1)
                     line = line.Remove(0, posicion)
 
                     full_path = full_path.Replace("(LOCAL)", talrovik_path1)
@@ -145,8 +127,6 @@ Partial Public Class ZalleNia
                 Loop
                 fic.Close()
             Catch ex As Exception
-
-            Finally
 
             End Try
 
@@ -220,7 +200,7 @@ Partial Public Class ZalleNia
     Private Sub Menu_Groups_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Menu_Groups.Opening
 
         Try
-            If List_Filter.Nodes Is Nothing = False Then
+            If List_Filter.Nodes IsNot Nothing Then
 
                 ' A group node offers only Rename Group. A file node offers the move and Rename
                 ' File commands.
@@ -325,7 +305,7 @@ Partial Public Class ZalleNia
         ' Ctrl+G arrives in KeyPress as character 7, so Ctrl+G opens the menu at the mouse.
         If Asc(e.KeyChar) = 7 Then
 
-            If List_Filter.SelectedNode Is Nothing = False Then
+            If List_Filter.SelectedNode IsNot Nothing Then
                 Menu_Groups.Show()
                 Menu_Groups.Left = System.Windows.Forms.Control.MousePosition.X
                 Menu_Groups.Top = System.Windows.Forms.Control.MousePosition.Y
@@ -370,7 +350,7 @@ Partial Public Class ZalleNia
 
     Private Sub RenameFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameFileToolStripMenuItem.Click
 
-        If List_Filter.SelectedNode Is Nothing = False Then
+        If List_Filter.SelectedNode IsNot Nothing Then
             Dim ZalleNia_Rename As New ZalleNia_Rename
             ZalleNia_Rename.t_Code1.Text = List_Filter.SelectedNode.Text
             ZalleNia_Rename.t_Code2.Text = List_Filter.SelectedNode.Text
@@ -489,7 +469,7 @@ Partial Public Class ZalleNia
 
     Private Sub rename_code()
         ' A group node has no file; the tree menu offers Rename File only on file nodes too.
-        If List_Filter.SelectedNode Is Nothing = False AndAlso List_Filter.SelectedNode.Tag.ToString <> "GR" Then RenameFileToolStripMenuItem_Click(Nothing, Nothing)
+        If List_Filter.SelectedNode IsNot Nothing AndAlso List_Filter.SelectedNode.Tag.ToString <> "GR" Then RenameFileToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
 
     Private Sub NewCodeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewCodeToolStripMenuItem.Click

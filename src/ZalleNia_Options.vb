@@ -31,7 +31,7 @@ Public Class ZalleNia_Options
         Else
             CK_Code.Checked = False
         End If
-        Code.Text = (Load_Settings_Ini("Code"))
+        Code.Text = Load_Settings_Ini("Code")
 
 
     End Sub
@@ -71,8 +71,6 @@ Public Class ZalleNia_Options
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Error")
-        Finally
-
         End Try
     End Sub
 
