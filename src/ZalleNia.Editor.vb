@@ -235,11 +235,11 @@ Partial Public Class ZalleNia
     Private Sub SaveFiles()
         Try
             If Com_Code.Text = "" Then
-                MsgBox("Insert Code", 16, "Attention!!!!")
+                MsgBox("Insert Code", MsgBoxStyle.Critical, "Attention!!!!")
                 Exit Sub
             End If
             If Type_file.Text = "" Then
-                MsgBox("Select type", 16, "Attention!!!!")
+                MsgBox("Select type", MsgBoxStyle.Critical, "Attention!!!!")
                 Exit Sub
             End If
             ' EXT stays empty when Type_file holds none of the three known labels.
@@ -278,7 +278,7 @@ Partial Public Class ZalleNia
             BR_SAVE.BackColor = Color.Transparent
             Loadfiles()
         Catch ex As Exception
-            MsgBox("Error Saving: " & ex.Message, 16, "Error!!!")
+            MsgBox("Error Saving: " & ex.Message, MsgBoxStyle.Critical, "Error!!!")
         End Try
 
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class ZalleNia
                         Com_Code.Select()
 
                     Catch ex As Exception
-                        MsgBox("Error Delete file : " & ex.Message, 16, "Error!!!")
+                        MsgBox("Error Delete file : " & ex.Message, MsgBoxStyle.Critical, "Error!!!")
                     End Try
 
                 End If
@@ -641,15 +641,17 @@ Partial Public Class ZalleNia
     ''' the word. When text_digit ends with a snippet's code, the snippet replaces it.
     ''' </summary>
     Private Sub Read_Keys()
-        Dim enders() As Integer = {8, 9, 13, 27, 32, 37, 38, 39, 40, 186, 187, 188, 189, 190, 191, 192, 219, 220, 221, 222}
-        For Each k As Integer In enders
+        Dim enders() As Keys = {Keys.Back, Keys.Tab, Keys.Enter, Keys.Escape, Keys.Space, Keys.Left, Keys.Up, Keys.Right, Keys.Down, _
+                                Keys.OemSemicolon, Keys.Oemplus, Keys.Oemcomma, Keys.OemMinus, Keys.OemPeriod, Keys.OemQuestion, Keys.Oemtilde, _
+                                Keys.OemOpenBrackets, Keys.OemPipe, Keys.OemCloseBrackets, Keys.OemQuotes}
+        For Each k As Keys In enders
             If GetAsyncKeyState(k) And 1 Then text_digit.Text = ""
         Next
-        For k As Integer = 48 To 105
-            ' Bit 0 of the answer: pressed since the last call. 48-57 digits, 65-90 letters,
-            ' 96-105 the numeric keypad's digits.
-            If (k <= 57 Or (k >= 65 And k <= 90) Or k >= 96) AndAlso (GetAsyncKeyState(k) And 1) Then
-                text_digit.Text &= If(k >= 96, Chr(k - 48), Chr(k))
+        For k As Integer = Keys.D0 To Keys.NumPad9
+            ' Bit 0 of the answer: pressed since the last call. The digits, the letters and the
+            ' numeric keypad's digits.
+            If (k <= Keys.D9 Or (k >= Keys.A And k <= Keys.Z) Or k >= Keys.NumPad0) AndAlso (GetAsyncKeyState(k) And 1) Then
+                text_digit.Text &= If(k >= Keys.NumPad0, Chr(k - Keys.NumPad0 + Keys.D0), Chr(k))
             End If
         Next
         For Each itm As ListViewItem In list_all.Items
