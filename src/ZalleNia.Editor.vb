@@ -1,8 +1,5 @@
-Imports System.Threading
 Imports System.IO
 Imports System.Drawing.Imaging
-Imports System.Drawing.Drawing2D
-Imports System.Runtime.InteropServices
 
 
 Partial Public Class ZalleNia

@@ -1,8 +1,6 @@
 Imports System
-Imports System.Threading
 Imports System.IO
 Imports System.Windows.Forms
-Imports Microsoft.Win32
 Imports System.ComponentModel
 Imports System.Drawing
 
